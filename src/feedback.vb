@@ -1,0 +1,3 @@
+Public Class feedback
+
+End Class
