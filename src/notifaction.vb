@@ -17,7 +17,7 @@ Public Class notifaction
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Me.Opacity = Me.Opacity + 0.01
-        If Me.Opacity = 0.2 Then
+        If Me.Opacity >= 1 Then
             Timer1.Stop()
         End If
     End Sub
